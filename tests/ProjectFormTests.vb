@@ -1,4 +1,3 @@
-Imports BraveNix
 
 Public Class ProjectFormTests
 
